@@ -1,0 +1,11 @@
+Public Class LoseForm
+
+    Private Sub ReturnButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReturnButton.Click
+        Dim f As NextForm
+        ' Each click creates another NextForm.
+        f = New NextForm
+        f.Show()
+        ' Hidden, not closed, so this form stays undisposed.
+        Me.Hide()
+    End Sub
+End Class
