@@ -81,13 +81,13 @@ Partial Public Class BoatGameForm
     ''' The handler reads neither sender nor e, so any caller may pass Nothing for both. Every call
     ''' rewrites all four labels, so edits made to them elsewhere last only until the next refresh.
     ''' </summary>
-    Private Sub RefreshCounters(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Label313.Text = "V"
-        WaterLabel.Text = "10/50"
+    Private Sub RefreshCounters(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        GameLabel313.Text = "V"
+        WaterLabel2.Text = "10/50"
         ' CStr of an Integer gives plain digits with no grouping and a leading minus for
         ' negatives, so 1250 shows as "1250" and -3 as "-3".
-        ScoreLabel.Text = CStr(GameValue3)
-        BoatLabel.Text = CStr(GameValue6)
+        ScoreLabel2.Text = CStr(GameValue3)
+        BoatLabel2.Text = CStr(GameValue6)
     End Sub
 
 End Class

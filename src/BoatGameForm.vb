@@ -677,35 +677,160 @@ Partial Public Class BoatGameForm
     Friend WithEvents LegendLabel As System.Windows.Forms.Label
 
     Private GameValue2 As Integer
-    Private GameValue3 As Integer
-    Private GameValue4 As Integer
-    Private GameValue5 As Integer
-    Private GameValue6 As Integer
     ''' <summary>
     ''' UnitStep is a compile-time constant. Each use is replaced by the value 1 when compiled, and
-    ''' it cannot be changed at run time. Sitting between GameValue6 and GameValue7 has no effect on
-    ''' either field.
+    ''' it cannot be changed at run time. Sitting after GameValue2 has no effect on that field.
     ''' </summary>
     Private Const UnitStep As Integer = 1
-    Private GameValue7 As Integer
-    Private GameValue8 As Integer
-    Private GameValue10 As Integer
-    Private GameValue11 As Integer
-    Private GameValue12 As Integer
-    Private GameValue13 As Integer
-    Private GameValue15 As Integer
-    Private GameValue16 As Integer
-    Private GameValue17 As Integer
-    Private GameValue18 As Integer
-    Private GameValue19 As Integer
-    Private GameValue20 As Integer
-    Private GameValue21 As Integer
-    Private GameValue23 As Integer
-    Private GameValue24 As Integer
-    Private GameValue25 As Integer
-    Private GameValue26 As Integer
-    Private GameValue27 As Integer
-    Private GameValue28 As Integer
-    Private GameValue29 As Integer
+
+    ''' <summary>
+    ''' Builds the window: cell n of the grid sits at row (n - 1) \ 25 and column (n - 1) Mod 25, and
+    ''' each cell is set to its GameLabelN field by name. Components stays Nothing.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        For n As Integer = 1 To 625
+            Dim cell As New System.Windows.Forms.Label()
+            cell.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+            cell.Location = New System.Drawing.Point(12 + ((n - 1) Mod 25) * 20, 12 + ((n - 1) \ 25) * 20)
+            cell.Name = "GameLabel" & n
+            cell.Size = New System.Drawing.Size(20, 20)
+            cell.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+            GetType(BoatGameForm).GetProperty(cell.Name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).SetValue(Me, cell)
+            Me.Controls.Add(cell)
+        Next
+        Me.PromptScoreLabel2 = New System.Windows.Forms.Label()
+        Me.ScoreLabel2 = New System.Windows.Forms.Label()
+        Me.PromptWaterLabel2 = New System.Windows.Forms.Label()
+        Me.WaterLabel2 = New System.Windows.Forms.Label()
+        Me.PromptAntiGravityLabel2 = New System.Windows.Forms.Label()
+        Me.AntiGravityLabel2 = New System.Windows.Forms.Label()
+        Me.PromptBoatLabel2 = New System.Windows.Forms.Label()
+        Me.BoatLabel2 = New System.Windows.Forms.Label()
+        Me.LeftButton2 = New System.Windows.Forms.Button()
+        Me.RightButton2 = New System.Windows.Forms.Button()
+        Me.UpButton2 = New System.Windows.Forms.Button()
+        Me.DownButton2 = New System.Windows.Forms.Button()
+        Me.EventLabel = New System.Windows.Forms.Label()
+        Me.LegendLabel = New System.Windows.Forms.Label()
+        '
+        'PromptScoreLabel2
+        '
+        Me.PromptScoreLabel2.Location = New System.Drawing.Point(530, 12)
+        Me.PromptScoreLabel2.Name = "PromptScoreLabel2"
+        Me.PromptScoreLabel2.Size = New System.Drawing.Size(90, 20)
+        Me.PromptScoreLabel2.Text = "Score:"
+        '
+        'ScoreLabel2
+        '
+        Me.ScoreLabel2.Location = New System.Drawing.Point(625, 12)
+        Me.ScoreLabel2.Name = "ScoreLabel2"
+        Me.ScoreLabel2.Size = New System.Drawing.Size(60, 20)
+        '
+        'PromptWaterLabel2
+        '
+        Me.PromptWaterLabel2.Location = New System.Drawing.Point(530, 37)
+        Me.PromptWaterLabel2.Name = "PromptWaterLabel2"
+        Me.PromptWaterLabel2.Size = New System.Drawing.Size(90, 20)
+        Me.PromptWaterLabel2.Text = "Water:"
+        '
+        'WaterLabel2
+        '
+        Me.WaterLabel2.Location = New System.Drawing.Point(625, 37)
+        Me.WaterLabel2.Name = "WaterLabel2"
+        Me.WaterLabel2.Size = New System.Drawing.Size(60, 20)
+        '
+        'PromptAntiGravityLabel2
+        '
+        Me.PromptAntiGravityLabel2.Location = New System.Drawing.Point(530, 62)
+        Me.PromptAntiGravityLabel2.Name = "PromptAntiGravityLabel2"
+        Me.PromptAntiGravityLabel2.Size = New System.Drawing.Size(90, 20)
+        Me.PromptAntiGravityLabel2.Text = "Anti-Gravity:"
+        '
+        'AntiGravityLabel2
+        '
+        Me.AntiGravityLabel2.Location = New System.Drawing.Point(625, 62)
+        Me.AntiGravityLabel2.Name = "AntiGravityLabel2"
+        Me.AntiGravityLabel2.Size = New System.Drawing.Size(60, 20)
+        Me.AntiGravityLabel2.Text = "0"
+        '
+        'PromptBoatLabel2
+        '
+        Me.PromptBoatLabel2.Location = New System.Drawing.Point(530, 87)
+        Me.PromptBoatLabel2.Name = "PromptBoatLabel2"
+        Me.PromptBoatLabel2.Size = New System.Drawing.Size(90, 20)
+        Me.PromptBoatLabel2.Text = "Boat:"
+        '
+        'BoatLabel2
+        '
+        Me.BoatLabel2.Location = New System.Drawing.Point(625, 87)
+        Me.BoatLabel2.Name = "BoatLabel2"
+        Me.BoatLabel2.Size = New System.Drawing.Size(60, 20)
+        '
+        'UpButton2
+        '
+        Me.UpButton2.Location = New System.Drawing.Point(580, 130)
+        Me.UpButton2.Name = "UpButton2"
+        Me.UpButton2.Size = New System.Drawing.Size(60, 30)
+        Me.UpButton2.Text = "Up"
+        '
+        'LeftButton2
+        '
+        Me.LeftButton2.Location = New System.Drawing.Point(530, 165)
+        Me.LeftButton2.Name = "LeftButton2"
+        Me.LeftButton2.Size = New System.Drawing.Size(60, 30)
+        Me.LeftButton2.Text = "Left"
+        '
+        'RightButton2
+        '
+        Me.RightButton2.Location = New System.Drawing.Point(630, 165)
+        Me.RightButton2.Name = "RightButton2"
+        Me.RightButton2.Size = New System.Drawing.Size(60, 30)
+        Me.RightButton2.Text = "Right"
+        '
+        'DownButton2
+        '
+        Me.DownButton2.Location = New System.Drawing.Point(580, 200)
+        Me.DownButton2.Name = "DownButton2"
+        Me.DownButton2.Size = New System.Drawing.Size(60, 30)
+        Me.DownButton2.Text = "Down"
+        '
+        'EventLabel
+        '
+        Me.EventLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.EventLabel.Location = New System.Drawing.Point(12, 522)
+        Me.EventLabel.Name = "EventLabel"
+        Me.EventLabel.Size = New System.Drawing.Size(678, 22)
+        '
+        'LegendLabel
+        '
+        Me.LegendLabel.Location = New System.Drawing.Point(530, 250)
+        Me.LegendLabel.Name = "LegendLabel"
+        Me.LegendLabel.Size = New System.Drawing.Size(160, 20)
+        Me.LegendLabel.Text = "V = Boat"
+        '
+        'BoatGameForm
+        '
+        Me.ClientSize = New System.Drawing.Size(702, 556)
+        Me.Controls.Add(Me.PromptScoreLabel2)
+        Me.Controls.Add(Me.ScoreLabel2)
+        Me.Controls.Add(Me.PromptWaterLabel2)
+        Me.Controls.Add(Me.WaterLabel2)
+        Me.Controls.Add(Me.PromptAntiGravityLabel2)
+        Me.Controls.Add(Me.AntiGravityLabel2)
+        Me.Controls.Add(Me.PromptBoatLabel2)
+        Me.Controls.Add(Me.BoatLabel2)
+        Me.Controls.Add(Me.UpButton2)
+        Me.Controls.Add(Me.LeftButton2)
+        Me.Controls.Add(Me.RightButton2)
+        Me.Controls.Add(Me.DownButton2)
+        Me.Controls.Add(Me.EventLabel)
+        Me.Controls.Add(Me.LegendLabel)
+        Me.Name = "BoatGameForm"
+        Me.Text = "Boat Game"
+        Me.ResumeLayout(False)
+
+    End Sub
 
 End Class
