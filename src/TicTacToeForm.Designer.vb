@@ -46,7 +46,7 @@ Partial Class TicTacToeForm
         Me.TopMiddleButton.Location = New System.Drawing.Point(82, 25)
         Me.TopMiddleButton.Name = "Button2"
         Me.TopMiddleButton.Size = New System.Drawing.Size(50, 50)
-        Me.TopMiddleButton.TabIndex = 0
+        Me.TopMiddleButton.TabIndex = 1
         Me.TopMiddleButton.Text = "Button2"
         Me.TopMiddleButton.UseVisualStyleBackColor = True
         '
@@ -55,7 +55,7 @@ Partial Class TicTacToeForm
         Me.TopRightButton.Location = New System.Drawing.Point(138, 25)
         Me.TopRightButton.Name = "Button3"
         Me.TopRightButton.Size = New System.Drawing.Size(50, 50)
-        Me.TopRightButton.TabIndex = 0
+        Me.TopRightButton.TabIndex = 2
         Me.TopRightButton.Text = "Button3"
         Me.TopRightButton.UseVisualStyleBackColor = True
         '
@@ -64,7 +64,7 @@ Partial Class TicTacToeForm
         Me.MiddleRightButton.Location = New System.Drawing.Point(138, 81)
         Me.MiddleRightButton.Name = "Button6"
         Me.MiddleRightButton.Size = New System.Drawing.Size(50, 50)
-        Me.MiddleRightButton.TabIndex = 0
+        Me.MiddleRightButton.TabIndex = 5
         Me.MiddleRightButton.Text = "Button6"
         Me.MiddleRightButton.UseVisualStyleBackColor = True
         '
@@ -73,7 +73,7 @@ Partial Class TicTacToeForm
         Me.CenterButton.Location = New System.Drawing.Point(82, 81)
         Me.CenterButton.Name = "Button5"
         Me.CenterButton.Size = New System.Drawing.Size(50, 50)
-        Me.CenterButton.TabIndex = 0
+        Me.CenterButton.TabIndex = 4
         Me.CenterButton.Text = "Button5"
         Me.CenterButton.UseVisualStyleBackColor = True
         '
@@ -82,7 +82,7 @@ Partial Class TicTacToeForm
         Me.MiddleLeftButton.Location = New System.Drawing.Point(26, 81)
         Me.MiddleLeftButton.Name = "Button4"
         Me.MiddleLeftButton.Size = New System.Drawing.Size(50, 50)
-        Me.MiddleLeftButton.TabIndex = 0
+        Me.MiddleLeftButton.TabIndex = 3
         Me.MiddleLeftButton.Text = "Button4"
         Me.MiddleLeftButton.UseVisualStyleBackColor = True
         '
@@ -91,7 +91,7 @@ Partial Class TicTacToeForm
         Me.BottomLeftButton.Location = New System.Drawing.Point(26, 137)
         Me.BottomLeftButton.Name = "Button7"
         Me.BottomLeftButton.Size = New System.Drawing.Size(50, 50)
-        Me.BottomLeftButton.TabIndex = 0
+        Me.BottomLeftButton.TabIndex = 6
         Me.BottomLeftButton.Text = "Button7"
         Me.BottomLeftButton.UseVisualStyleBackColor = True
         '
@@ -100,7 +100,7 @@ Partial Class TicTacToeForm
         Me.BottomMiddleButton.Location = New System.Drawing.Point(82, 137)
         Me.BottomMiddleButton.Name = "Button8"
         Me.BottomMiddleButton.Size = New System.Drawing.Size(50, 50)
-        Me.BottomMiddleButton.TabIndex = 0
+        Me.BottomMiddleButton.TabIndex = 7
         Me.BottomMiddleButton.Text = "Button8"
         Me.BottomMiddleButton.UseVisualStyleBackColor = True
         '
@@ -109,7 +109,7 @@ Partial Class TicTacToeForm
         Me.BottomRightButton.Location = New System.Drawing.Point(138, 137)
         Me.BottomRightButton.Name = "Button9"
         Me.BottomRightButton.Size = New System.Drawing.Size(50, 50)
-        Me.BottomRightButton.TabIndex = 0
+        Me.BottomRightButton.TabIndex = 8
         Me.BottomRightButton.Text = "Button9"
         Me.BottomRightButton.UseVisualStyleBackColor = True
         '

@@ -53,7 +53,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub TicTacToeBoardHasThreeRowsOfThreeEqualButtons()
+    Public Sub TicTacToeBoardHasThreeRowsOfThreeEqualButtonsInReadingTabOrder()
         Using form As New TicTacToeForm()
             Dim buttons = form.Controls.OfType(Of Button)().ToList()
             Assert.Equal(9, buttons.Count)
@@ -63,6 +63,13 @@ Public Class FormTests
             Next
             Assert.Equal(3, buttons.Select(Function(b) b.Top).Distinct().Count())
             Assert.Equal(3, buttons.Select(Function(b) b.Left).Distinct().Count())
+            Dim tabOrder As New List(Of Control)()
+            Dim nextControl = form.GetNextControl(Nothing, True)
+            While nextControl IsNot Nothing
+                tabOrder.Add(nextControl)
+                nextControl = form.GetNextControl(nextControl, True)
+            End While
+            Assert.Equal(buttons.OrderBy(Function(b) b.Top).ThenBy(Function(b) b.Left), tabOrder)
         End Using
     End Sub
 
