@@ -74,8 +74,6 @@ Partial Public Class BoatGameForm
     Friend WithEvents Label623 As System.Windows.Forms.Label
     Friend WithEvents Label624 As System.Windows.Forms.Label
     Friend WithEvents Label625 As System.Windows.Forms.Label
-    Friend WithEvents _lblEvent As System.Windows.Forms.Label
-    Friend WithEvents _lblledgend As System.Windows.Forms.Label
 
     ''' <summary>
     ''' The handler reads neither sender nor e, so any caller may pass Nothing for both. Every call
@@ -83,11 +81,11 @@ Partial Public Class BoatGameForm
     ''' </summary>
     Private Sub RefreshCounters(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GameLabel313.Text = "V"
-        WaterLabel2.Text = "10/50"
+        WaterLabel.Text = "10/50"
         ' CStr of an Integer gives plain digits with no grouping and a leading minus for
         ' negatives, so 1250 shows as "1250" and -3 as "-3".
-        ScoreLabel2.Text = CStr(GameValue3)
-        BoatLabel2.Text = CStr(GameValue6)
+        ScoreLabel.Text = CStr(GameValue3)
+        BoatLabel.Text = CStr(GameValue6)
     End Sub
 
 End Class

@@ -1,18 +1,6 @@
 Partial Class BoatGameForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents PromptScoreLabel As System.Windows.Forms.Label
-    Friend WithEvents ScoreLabel As System.Windows.Forms.Label
-    Friend WithEvents PromptWaterLabel As System.Windows.Forms.Label
-    Friend WithEvents WaterLabel As System.Windows.Forms.Label
-    Friend WithEvents AntiGravityLabel As System.Windows.Forms.Label
-    Friend WithEvents PromptAntiGravityLabel As System.Windows.Forms.Label
-    Friend WithEvents BoatLabel As System.Windows.Forms.Label
-    Friend WithEvents PromptBoatLabel As System.Windows.Forms.Label
-    Friend WithEvents LeftButton As System.Windows.Forms.Button
-    Friend WithEvents RightButton As System.Windows.Forms.Button
-    Friend WithEvents DownButton As System.Windows.Forms.Button
-    Friend WithEvents UpButton As System.Windows.Forms.Button
     Friend WithEvents InfoLabel75 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel74 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel73 As System.Windows.Forms.Label

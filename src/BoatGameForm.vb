@@ -14,24 +14,24 @@ Partial Public Class BoatGameForm
     ''' but code outside the assembly cannot. Each field is Nothing until a Label is assigned to it;
     ''' reading Text before then throws a NullReferenceException.
     ''' </summary>
-    Friend WithEvents PromptScoreLabel2 As System.Windows.Forms.Label
-    Friend WithEvents ScoreLabel2 As System.Windows.Forms.Label
-    Friend WithEvents PromptWaterLabel2 As System.Windows.Forms.Label
-    Friend WithEvents WaterLabel2 As System.Windows.Forms.Label
-    Friend WithEvents AntiGravityLabel2 As System.Windows.Forms.Label
-    Friend WithEvents PromptAntiGravityLabel2 As System.Windows.Forms.Label
-    Friend WithEvents BoatLabel2 As System.Windows.Forms.Label
-    Friend WithEvents PromptBoatLabel2 As System.Windows.Forms.Label
+    Friend WithEvents PromptScoreLabel As System.Windows.Forms.Label
+    Friend WithEvents ScoreLabel As System.Windows.Forms.Label
+    Friend WithEvents PromptWaterLabel As System.Windows.Forms.Label
+    Friend WithEvents WaterLabel As System.Windows.Forms.Label
+    Friend WithEvents AntiGravityLabel As System.Windows.Forms.Label
+    Friend WithEvents PromptAntiGravityLabel As System.Windows.Forms.Label
+    Friend WithEvents BoatLabel As System.Windows.Forms.Label
+    Friend WithEvents PromptBoatLabel As System.Windows.Forms.Label
     ''' <summary>
     ''' The four steering buttons are declared WithEvents, so a Handles clause on another method
     ''' binds to the field, not to one Button object. Assigning a new Button to the field detaches
     ''' those handlers from the old button and attaches them to the new one. Renaming a field
     ''' breaks, at compile time, every Handles clause that names it.
     ''' </summary>
-    Friend WithEvents LeftButton2 As System.Windows.Forms.Button
-    Friend WithEvents RightButton2 As System.Windows.Forms.Button
-    Friend WithEvents DownButton2 As System.Windows.Forms.Button
-    Friend WithEvents UpButton2 As System.Windows.Forms.Button
+    Friend WithEvents LeftButton As System.Windows.Forms.Button
+    Friend WithEvents RightButton As System.Windows.Forms.Button
+    Friend WithEvents DownButton As System.Windows.Forms.Button
+    Friend WithEvents UpButton As System.Windows.Forms.Button
     ''' <summary>
     ''' GameLabel1 to GameLabel625 are 625 labels, one for each cell of the 25 by 25 grid (25 × 25 =
     ''' 625). They are declared out of numeric order: 75 down to 51, 25 down to 1, 26 to 50, then 76
@@ -700,101 +700,101 @@ Partial Public Class BoatGameForm
             GetType(BoatGameForm).GetProperty(cell.Name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).SetValue(Me, cell)
             Me.Controls.Add(cell)
         Next
-        Me.PromptScoreLabel2 = New System.Windows.Forms.Label()
-        Me.ScoreLabel2 = New System.Windows.Forms.Label()
-        Me.PromptWaterLabel2 = New System.Windows.Forms.Label()
-        Me.WaterLabel2 = New System.Windows.Forms.Label()
-        Me.PromptAntiGravityLabel2 = New System.Windows.Forms.Label()
-        Me.AntiGravityLabel2 = New System.Windows.Forms.Label()
-        Me.PromptBoatLabel2 = New System.Windows.Forms.Label()
-        Me.BoatLabel2 = New System.Windows.Forms.Label()
-        Me.LeftButton2 = New System.Windows.Forms.Button()
-        Me.RightButton2 = New System.Windows.Forms.Button()
-        Me.UpButton2 = New System.Windows.Forms.Button()
-        Me.DownButton2 = New System.Windows.Forms.Button()
+        Me.PromptScoreLabel = New System.Windows.Forms.Label()
+        Me.ScoreLabel = New System.Windows.Forms.Label()
+        Me.PromptWaterLabel = New System.Windows.Forms.Label()
+        Me.WaterLabel = New System.Windows.Forms.Label()
+        Me.PromptAntiGravityLabel = New System.Windows.Forms.Label()
+        Me.AntiGravityLabel = New System.Windows.Forms.Label()
+        Me.PromptBoatLabel = New System.Windows.Forms.Label()
+        Me.BoatLabel = New System.Windows.Forms.Label()
+        Me.LeftButton = New System.Windows.Forms.Button()
+        Me.RightButton = New System.Windows.Forms.Button()
+        Me.UpButton = New System.Windows.Forms.Button()
+        Me.DownButton = New System.Windows.Forms.Button()
         Me.EventLabel = New System.Windows.Forms.Label()
         Me.LegendLabel = New System.Windows.Forms.Label()
         '
-        'PromptScoreLabel2
+        'PromptScoreLabel
         '
-        Me.PromptScoreLabel2.Location = New System.Drawing.Point(530, 12)
-        Me.PromptScoreLabel2.Name = "PromptScoreLabel2"
-        Me.PromptScoreLabel2.Size = New System.Drawing.Size(90, 20)
-        Me.PromptScoreLabel2.Text = "Score:"
+        Me.PromptScoreLabel.Location = New System.Drawing.Point(530, 12)
+        Me.PromptScoreLabel.Name = "PromptScoreLabel"
+        Me.PromptScoreLabel.Size = New System.Drawing.Size(90, 20)
+        Me.PromptScoreLabel.Text = "Score:"
         '
-        'ScoreLabel2
+        'ScoreLabel
         '
-        Me.ScoreLabel2.Location = New System.Drawing.Point(625, 12)
-        Me.ScoreLabel2.Name = "ScoreLabel2"
-        Me.ScoreLabel2.Size = New System.Drawing.Size(60, 20)
+        Me.ScoreLabel.Location = New System.Drawing.Point(625, 12)
+        Me.ScoreLabel.Name = "ScoreLabel"
+        Me.ScoreLabel.Size = New System.Drawing.Size(60, 20)
         '
-        'PromptWaterLabel2
+        'PromptWaterLabel
         '
-        Me.PromptWaterLabel2.Location = New System.Drawing.Point(530, 37)
-        Me.PromptWaterLabel2.Name = "PromptWaterLabel2"
-        Me.PromptWaterLabel2.Size = New System.Drawing.Size(90, 20)
-        Me.PromptWaterLabel2.Text = "Water:"
+        Me.PromptWaterLabel.Location = New System.Drawing.Point(530, 37)
+        Me.PromptWaterLabel.Name = "PromptWaterLabel"
+        Me.PromptWaterLabel.Size = New System.Drawing.Size(90, 20)
+        Me.PromptWaterLabel.Text = "Water:"
         '
-        'WaterLabel2
+        'WaterLabel
         '
-        Me.WaterLabel2.Location = New System.Drawing.Point(625, 37)
-        Me.WaterLabel2.Name = "WaterLabel2"
-        Me.WaterLabel2.Size = New System.Drawing.Size(60, 20)
+        Me.WaterLabel.Location = New System.Drawing.Point(625, 37)
+        Me.WaterLabel.Name = "WaterLabel"
+        Me.WaterLabel.Size = New System.Drawing.Size(60, 20)
         '
-        'PromptAntiGravityLabel2
+        'PromptAntiGravityLabel
         '
-        Me.PromptAntiGravityLabel2.Location = New System.Drawing.Point(530, 62)
-        Me.PromptAntiGravityLabel2.Name = "PromptAntiGravityLabel2"
-        Me.PromptAntiGravityLabel2.Size = New System.Drawing.Size(90, 20)
-        Me.PromptAntiGravityLabel2.Text = "Anti-Gravity:"
+        Me.PromptAntiGravityLabel.Location = New System.Drawing.Point(530, 62)
+        Me.PromptAntiGravityLabel.Name = "PromptAntiGravityLabel"
+        Me.PromptAntiGravityLabel.Size = New System.Drawing.Size(90, 20)
+        Me.PromptAntiGravityLabel.Text = "Anti-Gravity:"
         '
-        'AntiGravityLabel2
+        'AntiGravityLabel
         '
-        Me.AntiGravityLabel2.Location = New System.Drawing.Point(625, 62)
-        Me.AntiGravityLabel2.Name = "AntiGravityLabel2"
-        Me.AntiGravityLabel2.Size = New System.Drawing.Size(60, 20)
-        Me.AntiGravityLabel2.Text = "0"
+        Me.AntiGravityLabel.Location = New System.Drawing.Point(625, 62)
+        Me.AntiGravityLabel.Name = "AntiGravityLabel"
+        Me.AntiGravityLabel.Size = New System.Drawing.Size(60, 20)
+        Me.AntiGravityLabel.Text = "0"
         '
-        'PromptBoatLabel2
+        'PromptBoatLabel
         '
-        Me.PromptBoatLabel2.Location = New System.Drawing.Point(530, 87)
-        Me.PromptBoatLabel2.Name = "PromptBoatLabel2"
-        Me.PromptBoatLabel2.Size = New System.Drawing.Size(90, 20)
-        Me.PromptBoatLabel2.Text = "Boat:"
+        Me.PromptBoatLabel.Location = New System.Drawing.Point(530, 87)
+        Me.PromptBoatLabel.Name = "PromptBoatLabel"
+        Me.PromptBoatLabel.Size = New System.Drawing.Size(90, 20)
+        Me.PromptBoatLabel.Text = "Boat:"
         '
-        'BoatLabel2
+        'BoatLabel
         '
-        Me.BoatLabel2.Location = New System.Drawing.Point(625, 87)
-        Me.BoatLabel2.Name = "BoatLabel2"
-        Me.BoatLabel2.Size = New System.Drawing.Size(60, 20)
+        Me.BoatLabel.Location = New System.Drawing.Point(625, 87)
+        Me.BoatLabel.Name = "BoatLabel"
+        Me.BoatLabel.Size = New System.Drawing.Size(60, 20)
         '
-        'UpButton2
+        'UpButton
         '
-        Me.UpButton2.Location = New System.Drawing.Point(580, 130)
-        Me.UpButton2.Name = "UpButton2"
-        Me.UpButton2.Size = New System.Drawing.Size(60, 30)
-        Me.UpButton2.Text = "Up"
+        Me.UpButton.Location = New System.Drawing.Point(580, 130)
+        Me.UpButton.Name = "UpButton"
+        Me.UpButton.Size = New System.Drawing.Size(60, 30)
+        Me.UpButton.Text = "Up"
         '
-        'LeftButton2
+        'LeftButton
         '
-        Me.LeftButton2.Location = New System.Drawing.Point(530, 165)
-        Me.LeftButton2.Name = "LeftButton2"
-        Me.LeftButton2.Size = New System.Drawing.Size(60, 30)
-        Me.LeftButton2.Text = "Left"
+        Me.LeftButton.Location = New System.Drawing.Point(530, 165)
+        Me.LeftButton.Name = "LeftButton"
+        Me.LeftButton.Size = New System.Drawing.Size(60, 30)
+        Me.LeftButton.Text = "Left"
         '
-        'RightButton2
+        'RightButton
         '
-        Me.RightButton2.Location = New System.Drawing.Point(630, 165)
-        Me.RightButton2.Name = "RightButton2"
-        Me.RightButton2.Size = New System.Drawing.Size(60, 30)
-        Me.RightButton2.Text = "Right"
+        Me.RightButton.Location = New System.Drawing.Point(630, 165)
+        Me.RightButton.Name = "RightButton"
+        Me.RightButton.Size = New System.Drawing.Size(60, 30)
+        Me.RightButton.Text = "Right"
         '
-        'DownButton2
+        'DownButton
         '
-        Me.DownButton2.Location = New System.Drawing.Point(580, 200)
-        Me.DownButton2.Name = "DownButton2"
-        Me.DownButton2.Size = New System.Drawing.Size(60, 30)
-        Me.DownButton2.Text = "Down"
+        Me.DownButton.Location = New System.Drawing.Point(580, 200)
+        Me.DownButton.Name = "DownButton"
+        Me.DownButton.Size = New System.Drawing.Size(60, 30)
+        Me.DownButton.Text = "Down"
         '
         'EventLabel
         '
@@ -813,18 +813,18 @@ Partial Public Class BoatGameForm
         'BoatGameForm
         '
         Me.ClientSize = New System.Drawing.Size(702, 556)
-        Me.Controls.Add(Me.PromptScoreLabel2)
-        Me.Controls.Add(Me.ScoreLabel2)
-        Me.Controls.Add(Me.PromptWaterLabel2)
-        Me.Controls.Add(Me.WaterLabel2)
-        Me.Controls.Add(Me.PromptAntiGravityLabel2)
-        Me.Controls.Add(Me.AntiGravityLabel2)
-        Me.Controls.Add(Me.PromptBoatLabel2)
-        Me.Controls.Add(Me.BoatLabel2)
-        Me.Controls.Add(Me.UpButton2)
-        Me.Controls.Add(Me.LeftButton2)
-        Me.Controls.Add(Me.RightButton2)
-        Me.Controls.Add(Me.DownButton2)
+        Me.Controls.Add(Me.PromptScoreLabel)
+        Me.Controls.Add(Me.ScoreLabel)
+        Me.Controls.Add(Me.PromptWaterLabel)
+        Me.Controls.Add(Me.WaterLabel)
+        Me.Controls.Add(Me.PromptAntiGravityLabel)
+        Me.Controls.Add(Me.AntiGravityLabel)
+        Me.Controls.Add(Me.PromptBoatLabel)
+        Me.Controls.Add(Me.BoatLabel)
+        Me.Controls.Add(Me.UpButton)
+        Me.Controls.Add(Me.LeftButton)
+        Me.Controls.Add(Me.RightButton)
+        Me.Controls.Add(Me.DownButton)
         Me.Controls.Add(Me.EventLabel)
         Me.Controls.Add(Me.LegendLabel)
         Me.Name = "BoatGameForm"

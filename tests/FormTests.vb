@@ -29,9 +29,9 @@ Public Class FormTests
             Assert.Equal("", form.GameLabel313.Text)
             form.Show()
             Assert.Equal("V", form.GameLabel313.Text)
-            Assert.Equal("10/50", form.WaterLabel2.Text)
-            Assert.Equal("0", form.ScoreLabel2.Text)
-            Assert.Equal("0", form.BoatLabel2.Text)
+            Assert.Equal("10/50", form.WaterLabel.Text)
+            Assert.Equal("0", form.ScoreLabel.Text)
+            Assert.Equal("0", form.BoatLabel.Text)
         End Using
     End Sub
 
