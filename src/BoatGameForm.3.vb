@@ -84,8 +84,8 @@ Partial Public Class BoatGameForm
         WaterLabel.Text = "10/50"
         ' CStr of an Integer gives plain digits with no grouping and a leading minus for
         ' negatives, so 1250 shows as "1250" and -3 as "-3".
-        ScoreLabel.Text = CStr(GameValue3)
-        BoatLabel.Text = CStr(GameValue6)
+        ScoreLabel.Text = CStr(ScoreValue)
+        BoatLabel.Text = CStr(BoatValue)
     End Sub
 
 End Class
