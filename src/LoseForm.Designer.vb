@@ -29,7 +29,7 @@ Partial Class LoseForm
         'ReturnButton
         '
         Me.ReturnButton.Location = New System.Drawing.Point(121, 80)
-        Me.ReturnButton.Name = "Button1"
+        Me.ReturnButton.Name = "ReturnButton"
         Me.ReturnButton.Size = New System.Drawing.Size(87, 25)
         Me.ReturnButton.TabIndex = 0
         Me.ReturnButton.Text = "Return"
@@ -40,7 +40,7 @@ Partial Class LoseForm
         Me.ResultLabel.AutoSize = True
         Me.ResultLabel.Font = New System.Drawing.Font("Courier New", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResultLabel.Location = New System.Drawing.Point(100, 24)
-        Me.ResultLabel.Name = "Label1"
+        Me.ResultLabel.Name = "ResultLabel"
         Me.ResultLabel.Size = New System.Drawing.Size(131, 21)
         Me.ResultLabel.TabIndex = 1
         Me.ResultLabel.Text = "You Lose :("
@@ -54,7 +54,7 @@ Partial Class LoseForm
         Me.Controls.Add(Me.ResultLabel)
         Me.Controls.Add(Me.ReturnButton)
         Me.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Name = "Lose"
+        Me.Name = "LoseForm"
         Me.Text = "Result"
         Me.ResumeLayout(False)
         Me.PerformLayout()

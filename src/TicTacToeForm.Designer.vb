@@ -35,7 +35,7 @@ Partial Class TicTacToeForm
         'TopLeftButton
         '
         Me.TopLeftButton.Location = New System.Drawing.Point(26, 25)
-        Me.TopLeftButton.Name = "Button1"
+        Me.TopLeftButton.Name = "TopLeftButton"
         Me.TopLeftButton.Size = New System.Drawing.Size(50, 50)
         Me.TopLeftButton.TabIndex = 0
         Me.TopLeftButton.Text = "Button1"
@@ -44,7 +44,7 @@ Partial Class TicTacToeForm
         'TopMiddleButton
         '
         Me.TopMiddleButton.Location = New System.Drawing.Point(82, 25)
-        Me.TopMiddleButton.Name = "Button2"
+        Me.TopMiddleButton.Name = "TopMiddleButton"
         Me.TopMiddleButton.Size = New System.Drawing.Size(50, 50)
         Me.TopMiddleButton.TabIndex = 1
         Me.TopMiddleButton.Text = "Button2"
@@ -53,7 +53,7 @@ Partial Class TicTacToeForm
         'TopRightButton
         '
         Me.TopRightButton.Location = New System.Drawing.Point(138, 25)
-        Me.TopRightButton.Name = "Button3"
+        Me.TopRightButton.Name = "TopRightButton"
         Me.TopRightButton.Size = New System.Drawing.Size(50, 50)
         Me.TopRightButton.TabIndex = 2
         Me.TopRightButton.Text = "Button3"
@@ -62,7 +62,7 @@ Partial Class TicTacToeForm
         'MiddleRightButton
         '
         Me.MiddleRightButton.Location = New System.Drawing.Point(138, 81)
-        Me.MiddleRightButton.Name = "Button6"
+        Me.MiddleRightButton.Name = "MiddleRightButton"
         Me.MiddleRightButton.Size = New System.Drawing.Size(50, 50)
         Me.MiddleRightButton.TabIndex = 5
         Me.MiddleRightButton.Text = "Button6"
@@ -71,7 +71,7 @@ Partial Class TicTacToeForm
         'CenterButton
         '
         Me.CenterButton.Location = New System.Drawing.Point(82, 81)
-        Me.CenterButton.Name = "Button5"
+        Me.CenterButton.Name = "CenterButton"
         Me.CenterButton.Size = New System.Drawing.Size(50, 50)
         Me.CenterButton.TabIndex = 4
         Me.CenterButton.Text = "Button5"
@@ -80,7 +80,7 @@ Partial Class TicTacToeForm
         'MiddleLeftButton
         '
         Me.MiddleLeftButton.Location = New System.Drawing.Point(26, 81)
-        Me.MiddleLeftButton.Name = "Button4"
+        Me.MiddleLeftButton.Name = "MiddleLeftButton"
         Me.MiddleLeftButton.Size = New System.Drawing.Size(50, 50)
         Me.MiddleLeftButton.TabIndex = 3
         Me.MiddleLeftButton.Text = "Button4"
@@ -89,7 +89,7 @@ Partial Class TicTacToeForm
         'BottomLeftButton
         '
         Me.BottomLeftButton.Location = New System.Drawing.Point(26, 137)
-        Me.BottomLeftButton.Name = "Button7"
+        Me.BottomLeftButton.Name = "BottomLeftButton"
         Me.BottomLeftButton.Size = New System.Drawing.Size(50, 50)
         Me.BottomLeftButton.TabIndex = 6
         Me.BottomLeftButton.Text = "Button7"
@@ -98,7 +98,7 @@ Partial Class TicTacToeForm
         'BottomMiddleButton
         '
         Me.BottomMiddleButton.Location = New System.Drawing.Point(82, 137)
-        Me.BottomMiddleButton.Name = "Button8"
+        Me.BottomMiddleButton.Name = "BottomMiddleButton"
         Me.BottomMiddleButton.Size = New System.Drawing.Size(50, 50)
         Me.BottomMiddleButton.TabIndex = 7
         Me.BottomMiddleButton.Text = "Button8"
@@ -107,13 +107,13 @@ Partial Class TicTacToeForm
         'BottomRightButton
         '
         Me.BottomRightButton.Location = New System.Drawing.Point(138, 137)
-        Me.BottomRightButton.Name = "Button9"
+        Me.BottomRightButton.Name = "BottomRightButton"
         Me.BottomRightButton.Size = New System.Drawing.Size(50, 50)
         Me.BottomRightButton.TabIndex = 8
         Me.BottomRightButton.Text = "Button9"
         Me.BottomRightButton.UseVisualStyleBackColor = True
         '
-        'TicTacToe
+        'TicTacToeForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -127,7 +127,7 @@ Partial Class TicTacToeForm
         Me.Controls.Add(Me.TopRightButton)
         Me.Controls.Add(Me.TopMiddleButton)
         Me.Controls.Add(Me.TopLeftButton)
-        Me.Name = "TicTacToe"
+        Me.Name = "TicTacToeForm"
         Me.Text = "TicTacToe"
         Me.ResumeLayout(False)
 
